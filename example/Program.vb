@@ -11,8 +11,8 @@ Module Program
         End If
         CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
         Dim code As cDCoEurocode_2_2004 = New wDCoEurocode_2_2004(New cDesignCodeStandIn(), 1)
-        Dim preferenceItem = CInt(args(0)), preferenceValue = CDbl(args(1))
-        Dim name = args(2), overwriteItem = CInt(args(3)), overwriteValue = CDbl(args(4))
+        Dim preferenceItem = Integer.Parse(args(0)), preferenceValue = Double.Parse(args(1), NumberStyles.Float)
+        Dim name = args(2), overwriteItem = Integer.Parse(args(3)), overwriteValue = Double.Parse(args(4), NumberStyles.Float)
         Dim value As Double, overwrite As Double, progDet As Boolean
 
         Console.WriteLine($"SetPreference({preferenceItem}, {preferenceValue}): status {code.SetPreference(preferenceItem, preferenceValue)}")
